@@ -413,14 +413,14 @@ Public Class ConverterForm
                 If string_ = "," Then string_ = "."
                 raioS += string_
             Next n
-            Dim andreLeg As Double = Val(raioS) * Math.Atan(1) / 1111.8 / 45.0
+            Dim andreLeg As Double = Val(raioS) * Math.Atan(1) / 111.18 / 45.0
             Dim taleroS$ = ""
             For n = 1 To Len(minutes.Text)
                 Dim huckepack_ As String = Mid(minutes.Text, n, 1)
                 If huckepack_ = "," Then huckepack_ = "."
                 taleroS += huckepack_
             Next n
-            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 1111.8 / 45.0
+            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 111.18 / 45.0
             Dim cosHuckepack As Double = Math.Cos(grundLeg)
             Dim cosDrehen As Double
             If Math.Sin(andreLeg) = 0 Then
@@ -453,7 +453,7 @@ Public Class ConverterForm
             If raio_ = 11 Then L2grad = -L2 - 150
             'Teilstreck---------END
             L2rd = L2grad * Math.Atan(1) / 45.0
-            Dim BdummyKleiner As Double = Val(raioS) / 1111.8 'grad
+            Dim BdummyKleiner As Double = Val(raioS) / 111.18 'grad
             Dim bMitte As Double = (90 - BdummyKleiner) * Math.Atan(1) / 45.0
             Dim b_back As Double = Math.Cos(bMitte) * Math.Cos(poleLat * Math.Atan(1) / 45.0) * Math.Cos(L2rd)
             b_back = b_back - Math.Sin(poleLat * Math.Atan(1) / 45.0) * Math.Sin(bMitte)

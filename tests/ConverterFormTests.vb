@@ -94,6 +94,31 @@ Public Class ConverterFormTests
         Assert.Equal(" 72", Box("lon").Text)
     End Sub
 
+    <Fact>
+    Public Sub IncBackToLatitudeLongitude()
+        Convert("18.9297", "72.8301")
+        form.reconvert()
+        Assert.InRange(Val(Box("lat").Text), 18.9296, 18.9298)
+        Assert.InRange(Val(Box("lon").Text), 72.83, 72.8302)
+    End Sub
+
+    <Fact>
+    Public Sub ReconvertPutsSectorZeroOnThePole()
+        form.reconvert()
+        Assert.Equal({" 28.6329", " 77.2196", "", ""},
+                     {Box("lat").Text, Box("lon").Text, Box("minutes").Text, Box("radius").Text})
+    End Sub
+
+    <Fact>
+    Public Sub ReconvertReadsCommasAsPoints()
+        Convert("18.9297", "72.8301")
+        Box("radius").Text = "1167,254"
+        Box("minutes").Text = "471,081"
+        form.reconvert()
+        Assert.InRange(Val(Box("lat").Text), 18.9296, 18.9298)
+        Assert.InRange(Val(Box("lon").Text), 72.83, 72.8302)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
     End Sub
