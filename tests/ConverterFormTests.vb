@@ -27,6 +27,7 @@ Public Class ConverterFormTests
         Assert.Contains("77.2196", Box("poleLonLabel").Text)
         Assert.Equal(CStr(Today), Box("dia").Text)
         Assert.Equal("1", Box("Label18").Text)
+        Assert.Equal({"18.9297", "72.8301"}, {Box("lat").Text, Box("lon").Text})
     End Sub
 
     <Fact>
