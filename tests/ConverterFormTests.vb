@@ -17,7 +17,16 @@ Public Class ConverterFormTests
         Box("lat").Text = latitude
         Box("lon").Focus()
         Box("lon").Text = longitude
+        ClickConvert()
+    End Sub
+
+    Private Sub ClickConvert()
         CType(Box("converta"), Button).PerformClick()
+    End Sub
+
+    Private Sub AssertBackAtDefaultPoint()
+        Assert.InRange(Val(Box("lat").Text), 18.9296, 18.9298)
+        Assert.InRange(Val(Box("lon").Text), 72.83, 72.8302)
     End Sub
 
     <Fact>
@@ -61,7 +70,7 @@ Public Class ConverterFormTests
             Box(side & "M").Text = values(1)
             Box(side & "S").Text = values(2)
         Next
-        CType(Box("converta"), Button).PerformClick()
+        ClickConvert()
         Assert.Equal(" 18.9297", Box("lat").Text)
         Assert.Equal("INC m6:471  r1167", Box("shortcode").Text)
     End Sub
@@ -90,7 +99,7 @@ Public Class ConverterFormTests
         Box("LatS").Text = ""
         Box("LonD").Focus()
         Box("LonD").Text = "72"
-        CType(Box("converta"), Button).PerformClick()
+        ClickConvert()
         Assert.Equal(" 18", Box("lat").Text)
         Assert.Equal(" 72", Box("lon").Text)
     End Sub
@@ -99,8 +108,7 @@ Public Class ConverterFormTests
     Public Sub IncBackToLatitudeLongitude()
         Convert("18.9297", "72.8301")
         form.reconvert()
-        Assert.InRange(Val(Box("lat").Text), 18.9296, 18.9298)
-        Assert.InRange(Val(Box("lon").Text), 72.83, 72.8302)
+        AssertBackAtDefaultPoint()
     End Sub
 
     <Fact>
@@ -116,8 +124,7 @@ Public Class ConverterFormTests
         Box("radius").Text = "1167,254"
         Box("minutes").Text = "471,081"
         form.reconvert()
-        Assert.InRange(Val(Box("lat").Text), 18.9296, 18.9298)
-        Assert.InRange(Val(Box("lon").Text), 72.83, 72.8302)
+        AssertBackAtDefaultPoint()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
