@@ -39,9 +39,10 @@ Public Class ConverterForm
             ToMinSec()
         ElseIf modus = "MinSek" Then
             ' Degrees plus minutes/60 plus seconds/3600, e.g. 18, 55, 46.92 gives about 18.9297.
-            ' Empty or "-" fields read as 0 through Val.
-            lat.Text = Str(Val(LatD.Text) + Val(LatM.Text) / 60.0 + Val(LatS.Text) / 3600.0)
-            lon.Text = Str(Val(LonD.Text) + Val(LonM.Text) / 60.0 + Val(LonS.Text) / 3600.0)
+            ' A "-" before the degrees, "-0" too, makes the whole value negative, e.g. -33, 30 gives
+            ' -33.5. Empty or "-" fields read as 0 through Val.
+            lat.Text = Str(If(Trim(LatD.Text) Like "-?*", -1, 1) * (Math.Abs(Val(LatD.Text)) + Val(LatM.Text) / 60.0 + Val(LatS.Text) / 3600.0))
+            lon.Text = Str(If(Trim(LonD.Text) Like "-?*", -1, 1) * (Math.Abs(Val(LonD.Text)) + Val(LonM.Text) / 60.0 + Val(LonS.Text) / 3600.0))
         End If
         control()
     End Sub
@@ -375,12 +376,12 @@ Public Class ConverterForm
     End Sub
 
     Sub ToMinSec()
-        ' Math.Abs drops the sign, so a southern or western value shows as positive degrees,
-        ' minutes and seconds.
+        ' Math.Abs splits the size of the value; a southern or western value keeps its sign as a
+        ' "-" before the degrees, e.g. -0.5 gives -0, 30 and 0.
         Dim grad% = Int(Math.Abs(Val(lat.Text)))
-        LatD.Text = Str(grad)
+        LatD.Text = If(Val(lat.Text) < 0, "-", " ") & grad
         Dim gradLon% = Int(Math.Abs(Val(lon.Text)))
-        LonD.Text = Str(gradLon)
+        LonD.Text = If(Val(lon.Text) < 0, "-", " ") & gradLon
         Dim controlDezimalLat# = Math.Abs(Val(lat.Text)) - grad
         Dim controlDezimalLon# = Math.Abs(Val(lon.Text)) - gradLon
         Dim ganzeDezimalLat% = Int(controlDezimalLat * 60)

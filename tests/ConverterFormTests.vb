@@ -73,6 +73,14 @@ Public Class ConverterFormTests
         ClickConvert()
         Assert.Equal(" 18.9297", Box("lat").Text)
         Assert.Equal("INC m6:471  r1167", Box("shortcode").Text)
+        Convert("-33.45", "-70.6667")
+        Box("LatD").Focus()
+        Box("LatD").Text = "-33"
+        Box("LatM").Focus()
+        Box("LatM").Text = "30"
+        ClickConvert()
+        Assert.Equal("-33.5", Box("lat").Text)
+        Assert.InRange(Val(Box("lon").Text), -70.6668, -70.6666)
     End Sub
 
     <Fact>
