@@ -227,15 +227,15 @@ Public Class ConverterForm
         While en >= 0
             Dim starter As Double = en
             Dim raio_ As Integer = Val(sector.Text)
-            ' Divides by 1111.8 per degree, so en = 1111.8 gives 1 degree.
-            Dim andreLeg As Double = en * Math.Atan(1) / 1111.8 / 45.0
+            ' Divides by 111.18 per degree, the scale convert writes, so en = 111.18 gives 1 degree.
+            Dim andreLeg As Double = en * Math.Atan(1) / 111.18 / 45.0
             Dim taleroS$ = ""
             For n = 1 To Len(minutes.Text)
                 Dim huckepack_ As String = Mid(minutes.Text, n, 1)
                 If huckepack_ = "," Then huckepack_ = "."
                 taleroS += huckepack_
             Next n
-            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 1111.8 / 45.0
+            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 111.18 / 45.0
             Dim cosHuckepack As Double = Math.Cos(grundLeg)
             Dim cosDrehen As Double
             If Math.Sin(andreLeg) = 0 Then
@@ -271,7 +271,7 @@ Public Class ConverterForm
             If raio_ = 11 Then L2grad = -L2 - 150
             L2rd = L2grad * Math.Atan(1) / 45.0
             'latitude Dummy rechnet 20 grid kleiner ers --raio--
-            Dim BdummyKleiner As Double = en / 1111.8 'grad
+            Dim BdummyKleiner As Double = en / 111.18 'grad
             ' 90 minus the angular radius, as used in the rotation back from pole-centred to
             ' geographic coordinates.
             Dim bMitte As Double = (90 - BdummyKleiner) * Math.Atan(1) / 45.0
