@@ -226,7 +226,7 @@ Public Class ConverterForm
         Dim en As Double = Val(raioS)
         While en >= 0
             Dim starter As Double = en
-            Dim raio_ As Integer = Val(sector.Text)
+            Dim sectorNumber As Integer = Val(sector.Text)
             ' Divides by 111.18 per degree, the scale convert writes, so en = 111.18 gives 1 degree.
             Dim andreLeg As Double = en * Math.Atan(1) / 111.18 / 45.0
             Dim taleroS$ = ""
@@ -257,18 +257,18 @@ Public Class ConverterForm
             Dim L2 As Double = DrehenAlfa * 45 / Math.Atan(1)
             ' Inverse of the sector cascade in convert: the sector's edge bearing minus or plus
             ' the in-sector angle gives the bearing back. Sector 12 is taken from 180.
-            If raio_ = 12 Then L2grad = 180 - L2
-            If raio_ = 1 Then L2grad = 150 - L2
-            If raio_ = 2 Then L2grad = 120 - L2
-            If raio_ = 3 Then L2grad = 90 - L2
-            If raio_ = 4 Then L2grad = 60 - L2
-            If raio_ = 5 Then L2grad = 30 - L2
-            If raio_ = 6 Then L2grad = -L2
-            If raio_ = 7 Then L2grad = -L2 - 30
-            If raio_ = 8 Then L2grad = -L2 - 60
-            If raio_ = 9 Then L2grad = -L2 - 90
-            If raio_ = 10 Then L2grad = -L2 - 120
-            If raio_ = 11 Then L2grad = -L2 - 150
+            If sectorNumber = 12 Then L2grad = 180 - L2
+            If sectorNumber = 1 Then L2grad = 150 - L2
+            If sectorNumber = 2 Then L2grad = 120 - L2
+            If sectorNumber = 3 Then L2grad = 90 - L2
+            If sectorNumber = 4 Then L2grad = 60 - L2
+            If sectorNumber = 5 Then L2grad = 30 - L2
+            If sectorNumber = 6 Then L2grad = -L2
+            If sectorNumber = 7 Then L2grad = -L2 - 30
+            If sectorNumber = 8 Then L2grad = -L2 - 60
+            If sectorNumber = 9 Then L2grad = -L2 - 90
+            If sectorNumber = 10 Then L2grad = -L2 - 120
+            If sectorNumber = 11 Then L2grad = -L2 - 150
             L2rd = L2grad * Math.Atan(1) / 45.0
             'latitude Dummy rechnet 20 grid kleiner ers --raio--
             Dim BdummyKleiner As Double = en / 111.18 'grad
@@ -401,8 +401,8 @@ Public Class ConverterForm
     ''' reads as 0 (empty or ".") puts the point on the pole itself.
     ''' </summary>
     Sub reconvert()
-        Dim raio_ As Integer = Val(sector.Text)
-        If raio_ = 0 Then
+        Dim sectorNumber As Integer = Val(sector.Text)
+        If sectorNumber = 0 Then
             minutes.Text = ""
             radius.Text = ""
             lat.Text = Str(poleLat)
@@ -440,18 +440,18 @@ Public Class ConverterForm
                 End If
             End If
             Dim L2 As Double = DrehenAlfa * 45 / Math.Atan(1)
-            If raio_ = 12 Then L2grad = 180 - L2
-            If raio_ = 1 Then L2grad = 150 - L2
-            If raio_ = 2 Then L2grad = 120 - L2
-            If raio_ = 3 Then L2grad = 90 - L2
-            If raio_ = 4 Then L2grad = 60 - L2
-            If raio_ = 5 Then L2grad = 30 - L2
-            If raio_ = 6 Then L2grad = -L2
-            If raio_ = 7 Then L2grad = -L2 - 30
-            If raio_ = 8 Then L2grad = -L2 - 60
-            If raio_ = 9 Then L2grad = -L2 - 90
-            If raio_ = 10 Then L2grad = -L2 - 120
-            If raio_ = 11 Then L2grad = -L2 - 150
+            If sectorNumber = 12 Then L2grad = 180 - L2
+            If sectorNumber = 1 Then L2grad = 150 - L2
+            If sectorNumber = 2 Then L2grad = 120 - L2
+            If sectorNumber = 3 Then L2grad = 90 - L2
+            If sectorNumber = 4 Then L2grad = 60 - L2
+            If sectorNumber = 5 Then L2grad = 30 - L2
+            If sectorNumber = 6 Then L2grad = -L2
+            If sectorNumber = 7 Then L2grad = -L2 - 30
+            If sectorNumber = 8 Then L2grad = -L2 - 60
+            If sectorNumber = 9 Then L2grad = -L2 - 90
+            If sectorNumber = 10 Then L2grad = -L2 - 120
+            If sectorNumber = 11 Then L2grad = -L2 - 150
             'Teilstreck---------END
             L2rd = L2grad * Math.Atan(1) / 45.0
             Dim BdummyKleiner As Double = Val(raioS) / 111.18 'grad
