@@ -219,9 +219,9 @@ Public Class ConverterForm
         For n = 1 To Len(radius.Text)
             ' Val only reads "." as a decimal point and stops at the first other character, so
             ' "12,5" would read as 12; commas are turned into points first.
-            Dim string_ As String = Mid(radius.Text, n, 1)
-            If string_ = "," Then string_ = "."
-            raioS += string_
+            Dim character As String = Mid(radius.Text, n, 1)
+            If character = "," Then character = "."
+            raioS += character
         Next n
         Dim en As Double = Val(raioS)
         While en >= 0
@@ -229,26 +229,26 @@ Public Class ConverterForm
             Dim sectorNumber As Integer = Val(sector.Text)
             ' Divides by 111.18 per degree, the scale convert writes, so en = 111.18 gives 1 degree.
             Dim andreLeg As Double = en * Math.Atan(1) / 111.18 / 45.0
-            Dim taleroS$ = ""
+            Dim minutesS$ = ""
             For n = 1 To Len(minutes.Text)
-                Dim huckepack_ As String = Mid(minutes.Text, n, 1)
-                If huckepack_ = "," Then huckepack_ = "."
-                taleroS += huckepack_
+                Dim character As String = Mid(minutes.Text, n, 1)
+                If character = "," Then character = "."
+                minutesS += character
             Next n
-            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 111.18 / 45.0
-            Dim cosHuckepack As Double = Math.Cos(grundLeg)
+            Dim grundLeg As Double = Val(minutesS) * Math.Atan(1) / 111.18 / 45.0
+            Dim cosGrundLeg As Double = Math.Cos(grundLeg)
             Dim cosDrehen As Double
             If Math.Sin(andreLeg) = 0 Then
                 cosDrehen = 1
             Else
                 ' Law of cosines solved for the angle between two equal sides andreLeg with base
                 ' grundLeg. The guard avoids dividing by zero when andreLeg is 0.
-                cosDrehen = (cosHuckepack - Math.Cos(andreLeg) * Math.Cos(andreLeg)) / (Math.Sin(andreLeg) * Math.Sin(andreLeg))
+                cosDrehen = (cosGrundLeg - Math.Cos(andreLeg) * Math.Cos(andreLeg)) / (Math.Sin(andreLeg) * Math.Sin(andreLeg))
             End If
-            If cosHuckepack = 1 Then
+            If cosGrundLeg = 1 Then
                 DrehenAlfa = 0
             Else
-                If cosHuckepack = -1 Then
+                If cosGrundLeg = -1 Then
                     DrehenAlfa = 4 * Math.Atan(1)
                 Else
                     DrehenAlfa = Math.Atan(-cosDrehen / Math.Sqrt(-cosDrehen * cosDrehen + 1)) + 2 * Math.Atan(1)
@@ -410,30 +410,30 @@ Public Class ConverterForm
         Else
             Dim raioS$ = ""
             For n = 1 To Len(radius.Text)
-                Dim string_ As String = Mid(radius.Text, n, 1)
-                If string_ = "," Then string_ = "."
-                raioS += string_
+                Dim character As String = Mid(radius.Text, n, 1)
+                If character = "," Then character = "."
+                raioS += character
             Next n
             Dim andreLeg As Double = Val(raioS) * Math.Atan(1) / 111.18 / 45.0
-            Dim taleroS$ = ""
+            Dim minutesS$ = ""
             For n = 1 To Len(minutes.Text)
-                Dim huckepack_ As String = Mid(minutes.Text, n, 1)
-                If huckepack_ = "," Then huckepack_ = "."
-                taleroS += huckepack_
+                Dim character As String = Mid(minutes.Text, n, 1)
+                If character = "," Then character = "."
+                minutesS += character
             Next n
-            Dim grundLeg As Double = Val(taleroS) * Math.Atan(1) / 111.18 / 45.0
-            Dim cosHuckepack As Double = Math.Cos(grundLeg)
+            Dim grundLeg As Double = Val(minutesS) * Math.Atan(1) / 111.18 / 45.0
+            Dim cosGrundLeg As Double = Math.Cos(grundLeg)
             Dim cosDrehen As Double
             If Math.Sin(andreLeg) = 0 Then
                 cosDrehen = 1
             Else
-                cosDrehen = (cosHuckepack - Math.Cos(andreLeg) * Math.Cos(andreLeg)) / (Math.Sin(andreLeg) * Math.Sin(andreLeg))
+                cosDrehen = (cosGrundLeg - Math.Cos(andreLeg) * Math.Cos(andreLeg)) / (Math.Sin(andreLeg) * Math.Sin(andreLeg))
             End If
             Dim DrehenAlfa As Double
-            If cosHuckepack = 1 Then
+            If cosGrundLeg = 1 Then
                 DrehenAlfa = 0
             Else
-                If cosHuckepack = -1 Then
+                If cosGrundLeg = -1 Then
                     DrehenAlfa = 4 * Math.Atan(1)
                 Else
                     DrehenAlfa = Math.Atan(-cosDrehen / Math.Sqrt(-cosDrehen * cosDrehen + 1)) + 2 * Math.Atan(1)
