@@ -223,12 +223,11 @@ Public Class ConverterForm
             If character = "," Then character = "."
             raioS += character
         Next n
-        Dim en As Double = Val(raioS)
-        While en >= 0
-            Dim starter As Double = en
+        Dim raioTest As Double = Val(raioS)
+        While raioTest >= 0
             Dim sectorNumber As Integer = Val(sector.Text)
-            ' Divides by 111.18 per degree, the scale convert writes, so en = 111.18 gives 1 degree.
-            Dim andreLeg As Double = en * Math.Atan(1) / 111.18 / 45.0
+            ' Divides by 111.18 per degree, the scale convert writes, so raioTest = 111.18 gives 1 degree.
+            Dim andreLeg As Double = raioTest * Math.Atan(1) / 111.18 / 45.0
             Dim minutesS$ = ""
             For n = 1 To Len(minutes.Text)
                 Dim character As String = Mid(minutes.Text, n, 1)
@@ -271,7 +270,7 @@ Public Class ConverterForm
             If sectorNumber = 11 Then L2grad = -L2 - 150
             L2rd = L2grad * Math.Atan(1) / 45.0
             'latitude Dummy rechnet 20 grid kleiner ers --raio--
-            Dim BdummyKleiner As Double = en / 111.18 'grad
+            Dim BdummyKleiner As Double = raioTest / 111.18 'grad
             ' 90 minus the angular radius, as used in the rotation back from pole-centred to
             ' geographic coordinates.
             Dim bMitte As Double = (90 - BdummyKleiner) * Math.Atan(1) / 45.0
@@ -370,7 +369,7 @@ Public Class ConverterForm
             If horaTest <> Val(sector.Text) Then
                 Exit While
             Else
-                en = en - 0.02
+                raioTest = raioTest - 0.02
             End If
         End While
     End Sub
